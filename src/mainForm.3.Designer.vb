@@ -1,0 +1,56 @@
+Partial Class mainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NewDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreviewBtn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeletaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Labela4 As System.Windows.Forms.Label
+    Friend WithEvents txtGroup As System.Windows.Forms.TextBox
+    Friend WithEvents GroupID As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManageGroupsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PresentedByToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LastNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Id2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents emailBtn As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TooltipsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OffToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanguageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tooltiptext1 As System.Windows.Forms.TextBox
+    Friend WithEvents tooltiptext2 As System.Windows.Forms.TextBox
+    Friend WithEvents tooltiptext4 As System.Windows.Forms.TextBox
+    Friend WithEvents tooltiptext3 As System.Windows.Forms.TextBox
+    Friend WithEvents tooltiptext6 As System.Windows.Forms.TextBox
+    Friend WithEvents tooltiptext5 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext5 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext4 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext3 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext2 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext1 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext8 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext6 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext11 As System.Windows.Forms.TextBox
+    Friend WithEvents msgtext9 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox1 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox11 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox2 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox3 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox4 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox5 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox6 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox7 As System.Windows.Forms.TextBox
+    Friend WithEvents infobox8 As System.Windows.Forms.TextBox
+End Class
