@@ -258,6 +258,7 @@ Partial Public Class mainForm
 
     Private Sub searchBox_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles searchBox.KeyDown
         If e.KeyCode = Keys.Enter Then
+            searchButton_Click(sender, e)
         End If
     End Sub
 
@@ -710,6 +711,13 @@ Partial Public Class mainForm
         My.Settings.Culture = ""
         GreekToolStripMenuItem.CheckState = CheckState.Unchecked
         EnglishToolStripMenuItem.CheckState = CheckState.Checked
+        MsgBox(infobox4.Text)
+    End Sub
+
+    Private Sub GreekToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GreekToolStripMenuItem.Click
+        My.Settings.Culture = "el"
+        EnglishToolStripMenuItem.CheckState = CheckState.Unchecked
+        GreekToolStripMenuItem.CheckState = CheckState.Checked
         MsgBox(infobox4.Text)
     End Sub
 
