@@ -85,22 +85,31 @@ Module TestSupport
         Return rows
     End Function
 
-    ''' <summary>
-    ''' A new database from the schema with two groups and three contacts (Ann Lee and Cy Lee in
-    ''' group 1 FRIENDS, Bob Adams in group 2 WORK), set as the program's db setting.
-    ''' </summary>
-    Function NewBook() As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "book" & Guid.NewGuid().ToString("N") & ".mdb")
+    Function TempFile(ByVal ending As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), "book" & Guid.NewGuid().ToString("N") & ending)
+    End Function
+
+    ''' <summary>A new database file made from the schema, with the rows that the SQL adds.</summary>
+    Function MakeDatabase(ByVal path As String, ByVal sql As String) As String
         Using con As New SqliteConnection("Data Source=" & path)
             con.Open()
-            Dim cmd As New SqliteCommand(File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")) &
+            Dim cmd As New SqliteCommand(File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql")) & sql, con)
+            cmd.ExecuteNonQuery()
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>
+    ''' A new database with two groups and three contacts (1 Ann Lee and 3 Al Leeds in group 1
+    ''' FRIENDS, 2 Bob Adams in group 2 WORK), set as the program's db setting.
+    ''' </summary>
+    Function NewBook() As String
+        Dim path As String = MakeDatabase(TempFile(".mdb"),
                 "INSERT INTO Groups (Name) VALUES ('FRIENDS'), ('WORK');" &
                 "INSERT INTO tblContacts (FirstName, Surname, Address1, Address2, Phone, Phone2, Postcode, Email, Notes, groupidd) VALUES " &
                 "('Ann', 'Lee', '1 High St', ' ', '555-1234', ' ', 'AB1 2CD', 'ann@example.com', 'Met at the fair', 1)," &
                 "('Bob', 'Adams', '2 Low Rd', 'Flat 3', '555-9876', '555-0000', 'ZZ9 9ZZ', ' ', 'Colleague', 2)," &
-                "('Cy', 'Lee', '3 Mid Way', ' ', '555-4444', ' ', 'CC3 3CC', 'cy@example.org', ' ', 1);", con)
-            cmd.ExecuteNonQuery()
-        End Using
+                "('Al', 'Leeds', '3 Mid Way', ' ', '555-4444', ' ', 'CC3 3CC', 'al@example.org', ' ', 1);")
         Dim settings = addressbook1.My.MySettings.Default
         settings.db = path
         settings.recordOrder = " ID ASC"
