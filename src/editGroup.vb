@@ -24,7 +24,7 @@ Public Class editGroup
 
     Private Sub btnCommit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCommit.Click
         If txtGroupName.Text.Length < 1 Then
-            MsgBox(mainForm.infobox13, MsgBoxStyle.Critical)
+            MsgBox(mainForm.infobox13.Text, MsgBoxStyle.Critical)
             Exit Sub
         End If
 

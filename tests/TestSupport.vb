@@ -19,6 +19,7 @@ Module TestSupport
         Dim failure As Exception = Nothing
         Dim t As New Thread(Sub()
                                 Try
+                                    Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                                     Messages.Clear() : steps.Clear() : lastTop = Nothing
                                     ticker = New Windows.Forms.Timer With {.Interval = 150}
                                     ticker.Start()
@@ -33,8 +34,9 @@ Module TestSupport
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
-        t.Join()
+        If Not t.Join(60000) Then Throw New TimeoutException("A window was left open: " & String.Join(", ", Messages))
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -52,7 +54,9 @@ Module TestSupport
         AddHandler top.VisibleChanged, Sub(s, a) If lastTop Is s Then lastTop = Nothing
         Dim text As FieldInfo = top.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
         If text IsNot Nothing Then Messages.Add(text.GetValue(top))
-        steps.Dequeue()(top)
+        ' Run after the tick, since a window that the step opens would stop the timer until it closes.
+        Dim [step] As Action(Of Form) = steps.Dequeue()
+        top.BeginInvoke(New Action(Sub() [step](top)))
     End Sub
 
     Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
