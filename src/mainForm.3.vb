@@ -171,7 +171,7 @@ Partial Public Class mainForm
     End Sub
 
     Sub BackupBaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-                                            Handles BackupBaseToolStripMenuItem.Click
+                                            Handles BackupBaseToolStripMenuItem.Click, ExportDbAsXlsexcelToolStripMenuItem.Click
 
 
         SaveDialog.DefaultExt = ".rtf"
@@ -180,6 +180,15 @@ Partial Public Class mainForm
         SaveDialog.Title = infobox7.Text
         SaveDialog.Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
         SaveDialog.FileName = "addressbook_txt.txt"
+        ' Export to Excel writes the same rows to an .xls file, the columns separated by tabs.
+        Dim sep As String = "|"
+        If sender Is ExportDbAsXlsexcelToolStripMenuItem Then
+            sep = vbTab
+            SaveDialog.DefaultExt = ".xls"
+            SaveDialog.Title = ExportDbAsXlsexcelToolStripMenuItem.Text.Replace("&", "")
+            SaveDialog.Filter = "Excel Files (*.xls)|*.xls|All Files (*.*)|*.*"
+            SaveDialog.FileName = "addressbook.xls"
+        End If
         If (SaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
             ' The export reloads every row, ignoring the current search and group filter, so the
@@ -205,14 +214,14 @@ Partial Public Class mainForm
             Dim writer As New StreamWriter(SaveDialog.FileName)
             Try
                 For i = 0 To ds.Tables("AddressBook").Rows.Count - 1
-                    ' Columns 1 to 9 are joined with "|", and column 0 is left out. A row comes
-                    ' out as, for example, Ann|Lee|1 High St|... .
-                    entry = ds.Tables("AddressBook").Rows(i).Item(1) + "|" + ds.Tables("AddressBook").Rows(i).Item(2) _
-                                 + "|" + ds.Tables("AddressBook").Rows(i).Item(3) + "|" _
-                                + ds.Tables("AddressBook").Rows(i).Item(4) + "|" _
-                                + ds.Tables("AddressBook").Rows(i).Item(5) + "|" + ds.Tables("AddressBook").Rows(i).Item(6) _
-                                + "|" + ds.Tables("AddressBook").Rows(i).Item(7) + "|" + ds.Tables("AddressBook").Rows(i).Item(8) _
-                                + "|" + ds.Tables("AddressBook").Rows(i).Item(9)
+                    ' Columns 1 to 9 are joined with sep, and column 0 is left out. A row comes
+                    ' out as, for example, Ann|Lee|1 High St|... in the text export.
+                    entry = ds.Tables("AddressBook").Rows(i).Item(1) + sep + ds.Tables("AddressBook").Rows(i).Item(2) _
+                                 + sep + ds.Tables("AddressBook").Rows(i).Item(3) + sep _
+                                + ds.Tables("AddressBook").Rows(i).Item(4) + sep _
+                                + ds.Tables("AddressBook").Rows(i).Item(5) + sep + ds.Tables("AddressBook").Rows(i).Item(6) _
+                                + sep + ds.Tables("AddressBook").Rows(i).Item(7) + sep + ds.Tables("AddressBook").Rows(i).Item(8) _
+                                + sep + ds.Tables("AddressBook").Rows(i).Item(9)
 
 
                     writer.WriteLine(entry)
@@ -674,7 +683,7 @@ Partial Public Class mainForm
         ' empty box therefore counts as no address.
         If txtEmail.Text.Length > 1 Then
             ' A mailto: URI is opened by whatever program is registered for mail links.
-            Process.Start(email)
+            BrowserExec.LaunchNewBrowser(email)
         Else
             MsgBox(infobox6.Text)
         End If
