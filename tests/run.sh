@@ -12,7 +12,7 @@ fi
 sh stubs/printer.sh || exit 1
 dotnet build tests -nologo -v q || exit 1
 results=$(mktemp)
-xvfb-run -a env MONO_IOMAP=all PATH="$PWD/stubs:$PATH" mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
+xvfb-run -a env MONO_IOMAP=all mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
   tests/bin/Debug/net48/addressbook1.Tests.dll -parallel none -xml "$results"
 rc=$?
 passed=$(grep -o 'passed="[0-9]*"' "$results" | head -1 | tr -dc 0-9)
