@@ -23,7 +23,7 @@ Public Class advsearchform
         Try
             resultList.Items.Clear()
             ds.Reset()
-            con.ConnectionString = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & My.Settings.db
+            con.ConnectionString = mainForm.qetconstring()
             Dim cmd As New OleDbCommand()
             sql = "SELECT ID,FirstName,Surname,Address1,Address2,Phone,Phone2,Postcode,Email,Notes,groupidd  FROM tblContacts "
             ' An empty text lists every contact, as the name search does.

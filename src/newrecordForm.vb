@@ -41,7 +41,7 @@ Public Class newrecordForm
         Try
             ' Reset drops the rows of an earlier call, so Fill does not add them again.
             dsb.Reset()
-            con.ConnectionString = qetconstring()
+            con.ConnectionString = mainForm.qetconstring()
             sql = "SELECT ID,Name FROM Groups "
             da = New OleDbDataAdapter(sql, con)
             da.Fill(dsb, "Groups")
@@ -96,7 +96,7 @@ Public Class newrecordForm
             Exit Sub
         End If
 
-        con.ConnectionString = qetconstring()
+        con.ConnectionString = mainForm.qetconstring()
         ds.Reset()
         Try
             commit()
@@ -113,15 +113,5 @@ Public Class newrecordForm
         ComboBox.SelectedIndex = -1
         Me.Close()
     End Sub
-
-    Function qetconstring() As String
-        Try
-            mainForm.db.Text = My.Settings.db
-            Return "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & mainForm.db.Text
-        Catch ex As Exception
-            MsgBox("(error #34) " & mainForm.msgtext1.Text, MsgBoxStyle.OkOnly)
-        End Try
-        Return Nothing
-    End Function
 
 End Class
