@@ -29,28 +29,6 @@ Public Class customiseForm
             ColorDialog1.Color = My.Settings(sender.Tag)
             If ColorDialog1.ShowDialog() = DialogResult.OK Then My.Settings(sender.Tag) = ColorDialog1.Color
         End If
-        ' Mono's bindings do not follow the settings' PropertyChanged, so every open window
-        ' reads its bound settings again. Twice: a Mono list box whose colour equals its group
-        ' box's follows the group box, and only the second read gives it its own colour.
-        For i As Integer = 1 To 2
-            For Each f As Form In Application.OpenForms
-                readBindings(f)
-            Next
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Children first, and no binding writes back: a control that follows its parent's new
-    ''' colour would otherwise store that colour in its own setting.
-    ''' </summary>
-    Sub readBindings(ByVal c As Control)
-        For Each child As Control In c.Controls
-            readBindings(child)
-        Next
-        For Each b As Binding In c.DataBindings
-            b.DataSourceUpdateMode = DataSourceUpdateMode.Never
-            b.ReadValue()
-        Next
     End Sub
 
 End Class

@@ -683,7 +683,7 @@ Partial Public Class mainForm
         ' empty box therefore counts as no address.
         If txtEmail.Text.Length > 1 Then
             ' A mailto: URI is opened by whatever program is registered for mail links.
-            BrowserExec.LaunchNewBrowser(email)
+            Process.Start(email)
         Else
             MsgBox(infobox6.Text)
         End If

@@ -5,16 +5,6 @@ Namespace My
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             ' Runs before the main form is created, so the form loads resources in this culture.
             My.Application.ChangeUICulture(My.Settings.Culture)
-            ' Mono reads a stored setting back without the leading space that the sort orders keep.
-            My.Settings.recordOrder = " " & My.Settings.recordOrder.TrimStart()
-        End Sub
-
-        Private Sub MyApplication_Shutdown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shutdown
-            ' Mono saves a setting that still holds its default value as empty. Given its own value
-            ' again, each setting is saved as it is.
-            For Each p As System.Configuration.SettingsProperty In My.Settings.Properties
-                My.Settings(p.Name) = My.Settings(p.Name)
-            Next
         End Sub
 
     End Class
