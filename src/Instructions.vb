@@ -9,7 +9,7 @@ Public Class Instructions
         Me.Text = mainForm.Titlea9.Text
         TextBox1.Text = "MAIN WINDOW" & vbCrLf & _
             "Type part of a first name or surname in the search box and press Enter or click Search." & vbCrLf & _
-            "Choose a group in the group list to see only its contacts; All shows everyone." & vbCrLf & _
+            "Choose a group in the group list and click Search (or press Enter in the search box) to see only its contacts; All shows everyone." & vbCrLf & _
             "Reset clears the search and shows all contacts again." & vbCrLf & _
             "Click a contact in the list to see its details." & vbCrLf & _
             "Add makes a new contact. Edit changes the contact shown. Delete removes it after you say Yes." & vbCrLf & _

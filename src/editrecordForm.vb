@@ -32,5 +32,12 @@ Public Class editrecordForm
         Dim da As System.Data.OleDb.OleDbDataAdapter = fieldsAdapter("UPDATE tblContacts SET FirstName=?,Surname=?,Address1=?,Address2=?,Phone=?,Phone2=?,Postcode=?,Email=?,Notes=?,groupidd=? WHERE ID=?")
         da.SelectCommand.Parameters.AddWithValue("?", mainForm.ID.Text)
         da.Fill(ds, "AddressBook")
+        ' The main window shows the contact as saved, so Preview, Email and a second Edit act on it.
+        Dim shown() As TextBox = {mainForm.txtFirstName, mainForm.txtSurname, mainForm.txtAddress1, mainForm.txtAddress2, mainForm.txtPhone1, mainForm.txtPhone2, mainForm.txtPostcode, mainForm.txtEmail, mainForm.txtNotes}
+        For i As Integer = 0 To shown.Length - 1
+            shown(i).Text = If(fields()(i).Text.Length = 0, " ", fields()(i).Text)
+        Next
+        mainForm.GroupID.Text = If(ComboBox.SelectedIndex < 0, 0, dsb.Tables("Groups").Rows(ComboBox.SelectedIndex)(0))
+        mainForm.txtGroup.Text = ComboBox.Text
     End Sub
 End Class

@@ -34,6 +34,7 @@ Public Class ContactWindowsTests
                              Click("Edit")(f)
                          End Sub)
                   main.btnEdit.PerformClick()
+                  Assert.Equal({"Ann", "Lane", "1 High St", "WORK", "2", "1"}, {main.txtFirstName.Text, main.txtSurname.Text, main.txtAddress1.Text, main.txtGroup.Text, main.GroupID.Text, main.ID.Text})
                   Assert.Equal({"1|Ann|Lane|1 High St|2"}, Query(addressbook1.My.Settings.db, "SELECT ID, FirstName, Surname, Address1, groupidd FROM tblContacts WHERE ID = 1"))
                   main.searchList.SelectedIndex = 0
                   Assert.Equal({"Ann Lane", "WORK"}, {Items(main.searchList)(0), main.txtGroup.Text})
@@ -85,21 +86,14 @@ Public Class ContactWindowsTests
     Sub TheEmailButtonHandsOnTheShownAddressOnly()
         RunUi(Sub()
                   Dim main = OpenMain()
-                  Dim log As String = TempFile(".log")
-                  Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
-                  Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs")) & ":" & Environment.GetEnvironmentVariable("PATH"))
+                  Dim log As String = BrowserLog()
                   main.searchList.SelectedIndex = 1
                   Answer(Click("OK"))
                   main.emailBtn.PerformClick()
                   main.searchList.SelectedIndex = 0
                   main.emailBtn.PerformClick()
                   Assert.Equal({main.infobox6.Text}, Messages)
-                  For i As Integer = 1 To 50
-                      If File.Exists(log) Then Exit For
-                      Threading.Thread.Sleep(100)
-                  Next
-                  Threading.Thread.Sleep(200)
-                  Assert.Equal({"mailto:ann@example.com"}, File.ReadAllLines(log))
+                  Assert.Equal({"mailto:ann@example.com"}, Opened(log, 1))
               End Sub)
     End Sub
 End Class

@@ -127,6 +127,15 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub FileExitClosesTheMainWindow()
+        RunUi(Sub()
+                  Dim main = OpenMain()
+                  main.ExitToolStripMenuItem.PerformClick()
+                  Assert.True(main.IsDisposed)
+              End Sub)
+    End Sub
+
+    <Fact>
     Sub GreekIsStoredAndAMainWindowMadeUnderItIsGreek()
         RunUi(Sub()
                   Dim main = OpenMain()

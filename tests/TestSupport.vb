@@ -130,6 +130,26 @@ Module TestSupport
         Return main
     End Function
 
+    ''' <summary>
+    ''' Puts stubs/xdg-open first on PATH, logging to a new file whose path is returned.
+    ''' </summary>
+    Function BrowserLog() As String
+        Dim log As String = TempFile(".log")
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs")) & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return log
+    End Function
+
+    ''' <summary>The addresses logged once the log holds count of them, or after 5 seconds.</summary>
+    Function Opened(ByVal log As String, ByVal count As Integer) As String()
+        For i As Integer = 1 To 50
+            If File.Exists(log) AndAlso File.ReadAllLines(log).Length >= count Then Exit For
+            Thread.Sleep(100)
+        Next
+        Thread.Sleep(200)
+        Return If(File.Exists(log), File.ReadAllLines(log), {})
+    End Function
+
     Function Items(ByVal list As ListBox) As String()
         Return list.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray()
     End Function
