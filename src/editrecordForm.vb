@@ -33,11 +33,12 @@ Public Class editrecordForm
         da.SelectCommand.Parameters.AddWithValue("?", mainForm.ID.Text)
         da.Fill(ds, "AddressBook")
         ' The main window shows the contact as saved, so Preview, Email and a second Edit act on it.
+        Dim values() As Object = stored()
         Dim shown() As TextBox = {mainForm.txtFirstName, mainForm.txtSurname, mainForm.txtAddress1, mainForm.txtAddress2, mainForm.txtPhone1, mainForm.txtPhone2, mainForm.txtPostcode, mainForm.txtEmail, mainForm.txtNotes}
         For i As Integer = 0 To shown.Length - 1
-            shown(i).Text = If(fields()(i).Text.Length = 0, " ", fields()(i).Text)
+            shown(i).Text = values(i)
         Next
-        mainForm.GroupID.Text = If(ComboBox.SelectedIndex < 0, 0, dsb.Tables("Groups").Rows(ComboBox.SelectedIndex)(0))
+        mainForm.GroupID.Text = values(shown.Length)
         mainForm.txtGroup.Text = ComboBox.Text
     End Sub
 End Class

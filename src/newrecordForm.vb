@@ -66,17 +66,26 @@ Public Class newrecordForm
     End Sub
 
     ''' <summary>
-    ''' An adapter for sql whose first ten ? take the fields and the group ID, in the order FirstName,
-    ''' Surname, Address1, Address2, Phone, Phone2, Postcode, Email, Notes, groupidd.
+    ''' The values stored for the fields and the group ID, in the order FirstName, Surname, Address1,
+    ''' Address2, Phone, Phone2, Postcode, Email, Notes, groupidd.
     ''' </summary>
-    Protected Function fieldsAdapter(ByVal sql As String) As OleDbDataAdapter
-        Dim a As New OleDbDataAdapter(sql, con)
+    Protected Function stored() As Object()
+        Dim values As New Generic.List(Of Object)
         For Each t As TextBox In fields()
             ' The lists read every column as text, so an empty field is stored as a space.
-            a.SelectCommand.Parameters.AddWithValue("?", If(t.Text.Length = 0, " ", t.Text))
+            values.Add(If(t.Text.Length = 0, " ", t.Text))
         Next
         ' No group chosen stores 0.
-        a.SelectCommand.Parameters.AddWithValue("?", If(ComboBox.SelectedIndex < 0, 0, dsb.Tables("Groups").Rows(ComboBox.SelectedIndex)(0)))
+        values.Add(If(ComboBox.SelectedIndex < 0, 0, dsb.Tables("Groups").Rows(ComboBox.SelectedIndex)(0)))
+        Return values.ToArray()
+    End Function
+
+    ''' <summary>An adapter for sql whose first ten ? take the stored values.</summary>
+    Protected Function fieldsAdapter(ByVal sql As String) As OleDbDataAdapter
+        Dim a As New OleDbDataAdapter(sql, con)
+        For Each value As Object In stored()
+            a.SelectCommand.Parameters.AddWithValue("?", value)
+        Next
         Return a
     End Function
 
