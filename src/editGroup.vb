@@ -29,10 +29,10 @@ Public Class editGroup
         End If
 
         con.ConnectionString = Me.qetconstring
-        con.Open()
 
         ds.Reset()
         Try
+            con.Open()
             sql = "UPDATE groups  SET Name=? WHERE ID=?"
             da = New OleDbDataAdapter(sql, con)
             da.SelectCommand.Parameters.AddWithValue("?", txtGroupName.Text)
@@ -43,11 +43,11 @@ Public Class editGroup
             ' Fill executes the adapter's command, which here is the UPDATE, so no rows come back
             ' into ds.
             da.Fill(ds, "Groups")
-            con.Close()
 
         Catch ex As Exception
             MsgBox(mainForm.msgtext9.Text, MsgBoxStyle.Critical)
         End Try
+        con.Close()
         ' The other forms are refreshed whether or not the update succeeded.
         groupsForm.updateGroupList()
         groupsForm.populateListbox()

@@ -173,6 +173,9 @@ Public Class groupsForm
                     con.Close()
                     updateGroupList()
                     populateListbox()
+                    ' The list is filled again with no row selected, so no group is chosen.
+                    txtID.Text = ""
+                    txtIDName.Text = ""
 
                 Case Is = vbNo
 

@@ -118,26 +118,26 @@ Partial Public Class mainForm
         If inc > -1 Then
             Try
 
-                ' Each field is first set to "-". If reading the column throws, for example on a
-                ' null value, that field shows "-", and the fields after it are not updated.
+                ' Each field is first set to "-". If reading the column throws, that field shows "-",
+                ' and the fields after it are not updated. A null column shows as an empty field.
                 txtFirstName.Text = "-"
-                txtFirstName.Text = ds.Tables("AddressBook").Rows(inc)(1)
+                txtFirstName.Text = ds.Tables("AddressBook").Rows(inc)(1).ToString
                 txtSurname.Text = "-"
-                txtSurname.Text = ds.Tables("AddressBook").Rows(inc)(2)
+                txtSurname.Text = ds.Tables("AddressBook").Rows(inc)(2).ToString
                 txtAddress1.Text = "-"
-                txtAddress1.Text = ds.Tables("AddressBook").Rows(inc)(3)
+                txtAddress1.Text = ds.Tables("AddressBook").Rows(inc)(3).ToString
                 txtAddress2.Text = "-"
-                txtAddress2.Text = ds.Tables("AddressBook").Rows(inc)(4)
+                txtAddress2.Text = ds.Tables("AddressBook").Rows(inc)(4).ToString
                 txtPhone1.Text = "-"
-                txtPhone1.Text = ds.Tables("AddressBook").Rows(inc)(5)
+                txtPhone1.Text = ds.Tables("AddressBook").Rows(inc)(5).ToString
                 txtPhone2.Text = "-"
-                txtPhone2.Text = ds.Tables("AddressBook").Rows(inc)(6)
+                txtPhone2.Text = ds.Tables("AddressBook").Rows(inc)(6).ToString
                 txtPostcode.Text = "-"
-                txtPostcode.Text = ds.Tables("AddressBook").Rows(inc)(7)
+                txtPostcode.Text = ds.Tables("AddressBook").Rows(inc)(7).ToString
                 txtEmail.Text = "-"
-                txtEmail.Text = ds.Tables("AddressBook").Rows(inc)(8)
+                txtEmail.Text = ds.Tables("AddressBook").Rows(inc)(8).ToString
                 txtNotes.Text = "-"
-                txtNotes.Text = ds.Tables("AddressBook").Rows(inc)(9)
+                txtNotes.Text = ds.Tables("AddressBook").Rows(inc)(9).ToString
 
                 ID.Text = "-"
                 ID.Text = ds.Tables("AddressBook").Rows(inc)(0)

@@ -293,8 +293,11 @@ Partial Public Class mainForm
                 MsgBox("Database : " & vbNewLine & My.Settings.db + vbNewLine & infobox8.Text + vbNewLine + SaveDialog.FileName)
 
             Catch ex As Exception
-
+                MsgBox("(error #12) " + msgtext6.Text, MsgBoxStyle.Critical)
             End Try
+            ' The list was cleared above, so it is filled again from the database.
+            updateSearchList()
+            populateListbox()
 
             documentTitle = SaveDialog.FileName
 
@@ -344,7 +347,8 @@ Partial Public Class mainForm
             For Each singleline In doc
                 If singleline.Length > 0 Then
                     Do While singleline.Length > 80
-                        'Find next space inside the line
+                        'Find next space inside the line, from character 80 of what is left
+                        numchars = 80
                         Do While Mid(singleline, numchars, 1) <> " " And numchars < singleline.Length
                             numchars = numchars + 1
                         Loop
@@ -378,6 +382,7 @@ Partial Public Class mainForm
         loadD.Title = infobox9.Text
         loadD.Filter = "Access Databases (*.mdb)|*.mdb|All Files (*.*)|*.*"
         loadD.FileName = "addressbook.mdb"
+        loadD.RestoreDirectory = True
         If (loadD.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
             searchList.Items.Clear()
@@ -458,8 +463,9 @@ Partial Public Class mainForm
         SaveDialog.FileName = "new_addressbook.mdb"
         If (SaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             ' The file named by qetconstring2 is a relative path. It is resolved against the
-            ' current directory, not Application.StartupPath. The new file is not opened, and the
-            ' db setting is left unchanged.
+            ' current directory, not Application.StartupPath; the file dialogs restore that
+            ' directory when they close. The new file is not opened, and the db setting is left
+            ' unchanged.
             FileCopy(qetconstring2, SaveDialog.FileName)
             documentTitle = SaveDialog.FileName
 

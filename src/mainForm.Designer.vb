@@ -926,6 +926,7 @@ Partial Class mainForm
         'SaveDialog
         '
         resources.ApplyResources(Me.SaveDialog, "SaveDialog")
+        Me.SaveDialog.RestoreDirectory = True
         '
         'OpenFileDialog1
         '

@@ -45,11 +45,11 @@ Public Class newgroupForm
         Else
             ' insert data into Groups table
             con.ConnectionString = qetconstring()
-            con.Open()
             ' The dataset is a form field, so tables from an earlier click are cleared first.
             ds.Reset()
 
             Try
+                con.Open()
                 sql = "INSERT INTO Groups (Name) VALUES (?)"
                 da = New OleDbDataAdapter(sql, con)
                 ' OleDb binds parameters by position, not by name, so this single "?" takes the
@@ -58,10 +58,10 @@ Public Class newgroupForm
                 ' Fill runs the INSERT as its select command; no rows come back, so the dataset
                 ' stays empty and only the insert matters.
                 da.Fill(ds, "Groups")
-                con.Close()
             Catch ex As Exception
                 MsgBox("(error #16) " & mainForm.msgtext11.Text, MsgBoxStyle.Critical)
             End Try
+            con.Close()
 
             ' These lists are reloaded whether or not the insert succeeded.
             groupsForm.updateGroupList()

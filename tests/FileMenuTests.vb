@@ -28,13 +28,16 @@ Public Class FileMenuTests
     End Sub
 
     <Fact>
-    Sub BackupCopiesTheDatabaseFile()
+    Sub BackupCopiesTheDatabaseFileKeepsTheListAndReportsAFailedCopy()
         RunUi(Sub()
                   Dim main = OpenMain()
                   Dim copy As String = TempFile(".mdb")
-                  Answer(ChooseFile(copy), Click("OK"))
+                  Answer(ChooseFile(copy), Click("OK"), ChooseFile(Path.Combine(TempFile(""), "backup.mdb")), Click("OK"))
                   main.BackupMdbToolStripMenuItem.PerformClick()
                   Assert.Equal(File.ReadAllBytes(addressbook1.My.Settings.db), File.ReadAllBytes(copy))
+                  Assert.Equal({"Ann Lee", "Bob Adams", "Al Leeds"}, Items(main.searchList))
+                  main.BackupMdbToolStripMenuItem.PerformClick()
+                  Assert.Equal({"(error #12) " & main.msgtext6.Text}, Messages.Skip(1))
               End Sub)
     End Sub
 

@@ -30,7 +30,7 @@ Public Class GroupsTests
     End Sub
 
     <Fact>
-    Sub AGroupInUseAndAnEmptyNameAreRefused()
+    Sub AGroupInUseAnEmptyNameAndAMissingDatabaseAreRefused()
         RunUi(Sub()
                   Dim main = OpenMain()
                   Dim groups As groupsForm = addressbook1.My.Forms.groupsForm
@@ -47,6 +47,26 @@ Public Class GroupsTests
                          End Sub, Click("OK"), Click("Close"))
                   groups.btnUpdate.PerformClick()
                   Assert.Equal({main.infobox16.Text, main.infobox17.Text, main.infobox13.Text, main.infobox13.Text}, Messages)
+                  ' The database is away while a group is added or renamed, and back when the error is answered.
+                  Dim db As String = addressbook1.My.Settings.db
+                  Dim back As Action(Of Form) = Sub(f)
+                                                    File.Move(db & ".away", db)
+                                                    Click("OK")(f)
+                                                End Sub
+                  File.Move(db, db & ".away")
+                  Answer(Sub(f)
+                             DirectCast(f, newgroupForm).txtGroupName.Text = "FAMILY"
+                             Click("Insert")(f)
+                         End Sub, back)
+                  groups.btnAddNew.PerformClick()
+                  groups.GroupList.SelectedIndex = 0
+                  File.Move(db, db & ".away")
+                  Answer(Sub(f)
+                             DirectCast(f, editGroup).txtGroupName.Text = "KIN"
+                             Click("Edit")(f)
+                         End Sub, back)
+                  groups.btnUpdate.PerformClick()
+                  Assert.Equal({"(error #16) " & main.msgtext11.Text, main.msgtext9.Text}, Messages.Skip(4))
                   Assert.Equal({"1|FRIENDS", "2|WORK"}, Query(addressbook1.My.Settings.db, "SELECT ID, Name FROM Groups"))
               End Sub)
     End Sub

@@ -53,13 +53,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Sub PickingAContactShowsItsFieldsAndGroupName()
+    Sub PickingAContactShowsItsFieldsAndGroupNameAndNullColumnsEmpty()
         RunUi(Sub()
                   Dim main = OpenMain()
+                  Dim shown = Function() {main.txtFirstName.Text, main.txtSurname.Text, main.txtAddress1.Text, main.txtAddress2.Text, main.txtPhone1.Text,
+                                          main.txtPhone2.Text, main.txtPostcode.Text, main.txtEmail.Text, main.txtNotes.Text, main.txtGroup.Text, main.ID.Text, main.GroupID.Text}
                   main.searchList.SelectedIndex = 1
-                  Assert.Equal({"Bob", "Adams", "2 Low Rd", "Flat 3", "555-9876", "555-0000", "ZZ9 9ZZ", " ", "Colleague", "WORK", "2", "2"},
-                               {main.txtFirstName.Text, main.txtSurname.Text, main.txtAddress1.Text, main.txtAddress2.Text, main.txtPhone1.Text,
-                                main.txtPhone2.Text, main.txtPostcode.Text, main.txtEmail.Text, main.txtNotes.Text, main.txtGroup.Text, main.ID.Text, main.GroupID.Text})
+                  Assert.Equal({"Bob", "Adams", "2 Low Rd", "Flat 3", "555-9876", "555-0000", "ZZ9 9ZZ", " ", "Colleague", "WORK", "2", "2"}, shown())
+                  Query(addressbook1.My.Settings.db, "INSERT INTO tblContacts (FirstName, Surname, groupidd) VALUES ('Eve', 'Stone', 1)")
+                  main.searchButton.PerformClick()
+                  ' An error message, should one show, is answered and recorded.
+                  Answer(Click("OK"))
+                  main.searchList.SelectedIndex = 3
+                  Assert.Equal({"Eve", "Stone", "", "", "", "", "", "", "", "FRIENDS", "4", "1"}, shown())
+                  Assert.Empty(Messages)
               End Sub)
     End Sub
 
