@@ -23,7 +23,7 @@ Public Class advsearchform
         Try
             resultList.Items.Clear()
             ds.Reset()
-            con.ConnectionString = mainForm.qetconstring()
+            con.ConnectionString = mainForm.getconstring()
             Dim cmd As New OleDbCommand()
             sql = "SELECT ID,FirstName,Surname,Address1,Address2,Phone,Phone2,Postcode,Email,Notes,groupidd  FROM tblContacts "
             ' An empty text lists every contact, as the name search does.

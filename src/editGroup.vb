@@ -28,7 +28,7 @@ Public Class editGroup
             Exit Sub
         End If
 
-        con.ConnectionString = Me.qetconstring
+        con.ConnectionString = Me.getconstring
 
         ds.Reset()
         Try
@@ -69,7 +69,7 @@ Public Class editGroup
     ''' Returns Nothing if reading the setting fails, after showing the error; also copies the
     ''' database path into mainForm.db.
     ''' </summary>
-    Function qetconstring() As String
+    Function getconstring() As String
         Dim con As String = Nothing
 
         Try

@@ -25,7 +25,7 @@ Public Class groupsForm
         ' Reset drops the old table so Fill does not add the rows again, which would shift list
         ' indexes.
         ds.Reset()
-        con.ConnectionString = qetconstring()
+        con.ConnectionString = getconstring()
         sql = "SELECT ID,Name FROM Groups "
         da = New OleDb.OleDbDataAdapter(sql, con)
         da.Fill(ds, "Groups")
@@ -58,7 +58,7 @@ Public Class groupsForm
         End Try
     End Sub
 
-    Function qetconstring() As String
+    Function getconstring() As String
 
         Try
             db.Text = My.Settings.db
@@ -92,7 +92,7 @@ Public Class groupsForm
 
             ' Only groupidd is read, for the in-use check before a group is deleted.
             dsb.Reset()
-            con.ConnectionString = qetconstring()
+            con.ConnectionString = getconstring()
             sql = "SELECT groupidd  FROM tblContacts "
             da = New OleDb.OleDbDataAdapter(sql, con)
             da.Fill(dsb, "AddressBook")
@@ -160,7 +160,7 @@ Public Class groupsForm
                         End If
 
                     Next
-                    con.ConnectionString = qetconstring()
+                    con.ConnectionString = getconstring()
                     Try
                         sql = "DELETE FROM Groups WHERE ID=?"
                         da = New OleDb.OleDbDataAdapter(sql, con)

@@ -18,7 +18,7 @@ Partial Public Class mainForm
         Dim dcmd As New OleDbCommandBuilder(da)
         Select Case MsgBox(infobox2.Text, MsgBoxStyle.YesNo)
             Case MsgBoxResult.Yes
-                con.ConnectionString = qetconstring()
+                con.ConnectionString = getconstring()
                 Try
                     sql = "DELETE FROM tblContacts WHERE ID=?"
 
@@ -53,7 +53,7 @@ Partial Public Class mainForm
     End Sub
 
     Private Sub saveChanges()
-        con.ConnectionString = qetconstring()
+        con.ConnectionString = getconstring()
         'access must have field,mustn't contain NULL values..insert space in texbox                
         If txtFirstName.Text.Length = 0 Then txtFirstName.Text &= " "
         If txtSurname.Text.Length = 0 Then txtSurname.Text &= " "
@@ -197,7 +197,7 @@ Partial Public Class mainForm
             ds.Reset()
 
             Dim entry As String : Dim i As Integer
-            con.ConnectionString = qetconstring()
+            con.ConnectionString = getconstring()
 
 
             sql = "SELECT * FROM tblContacts   "
@@ -398,8 +398,8 @@ Partial Public Class mainForm
             ID.Text = ""
             ds.Reset()
             ' This string is built from the old path. It does no harm, because updateSearchList
-            ' calls qetconstring itself after My.Settings.db has been set to the new file below.
-            con.ConnectionString = qetconstring()
+            ' calls getconstring itself after My.Settings.db has been set to the new file below.
+            con.ConnectionString = getconstring()
             db.Text = loadD.FileName
             ' Setting db.Text above already raises db_TextChanged, which stores the same path.
             ' This line stores it directly as well.
@@ -415,7 +415,7 @@ Partial Public Class mainForm
     ''' Reading the path also writes it into db.Text, which raises db_TextChanged and saves it back,
     ''' so the box and the setting stay equal. The Jet 4.0 provider loads only in a 32-bit process.
     ''' </summary>
-    Public Function qetconstring() As String
+    Public Function getconstring() As String
         ' Returns the connection String
         Try
             db.Text = My.Settings.db
@@ -433,7 +433,7 @@ Partial Public Class mainForm
 
     ''' <summary>
     ''' This keeps the setting in step with the box. Every change is saved, including the one made
-    ''' inside qetconstring.
+    ''' inside getconstring.
     ''' </summary>
     Private Sub db_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles db.TextChanged
         My.Settings.db = db.Text
@@ -462,11 +462,11 @@ Partial Public Class mainForm
         SaveDialog.Filter = "Access Databases (*.mdb)|*.mdb|All Files (*.*)|*.*"
         SaveDialog.FileName = "new_addressbook.mdb"
         If (SaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-            ' The file named by qetconstring2 is a relative path. It is resolved against the
+            ' The file named by getTemplatePath is a relative path. It is resolved against the
             ' current directory, not Application.StartupPath; the file dialogs restore that
             ' directory when they close. The new file is not opened, and the db setting is left
             ' unchanged.
-            FileCopy(qetconstring2, SaveDialog.FileName)
+            FileCopy(getTemplatePath, SaveDialog.FileName)
             documentTitle = SaveDialog.FileName
 
             MsgBox(infobox11.Text + vbNewLine + SaveDialog.FileName + vbNewLine + infobox12.Text, MsgBoxStyle.Information)
@@ -474,7 +474,7 @@ Partial Public Class mainForm
         End If
     End Sub
 
-    Public Function qetconstring2() As String
+    Public Function getTemplatePath() As String
         Try
 
             Dim constring As String = "bu.bu"
@@ -586,7 +586,7 @@ Partial Public Class mainForm
         Try
             searchList.Items.Clear()
             ds.Reset()
-            con.ConnectionString = qetconstring()
+            con.ConnectionString = getconstring()
             Dim cmd As New OleDbCommand()
             sql = "SELECT ID,FirstName,Surname,Address1,Address2,Phone,Phone2,Postcode,Email,Notes,groupidd  FROM tblContacts "
             ' The parameters must be added in the same order as their ? marks. OLE DB binds them

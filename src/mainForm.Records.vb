@@ -68,7 +68,7 @@ Partial Public Class mainForm
 
             ' The table is read again on each call, so Reset above first drops the earlier
             ' "Groups" rows; otherwise Fill would add them to the old ones.
-            conb.ConnectionString = qetconstring()
+            conb.ConnectionString = getconstring()
             sql = "SELECT ID,Name FROM Groups  "
             dab = New OleDbDataAdapter(sql, conb)
             dab.Fill(dsb, "Groups")

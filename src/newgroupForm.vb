@@ -44,7 +44,7 @@ Public Class newgroupForm
             MsgBox(mainForm.infobox13.Text, MsgBoxStyle.Critical)
         Else
             ' insert data into Groups table
-            con.ConnectionString = qetconstring()
+            con.ConnectionString = getconstring()
             ' The dataset is a form field, so tables from an earlier click are cleared first.
             ds.Reset()
 
@@ -82,7 +82,7 @@ Public Class newgroupForm
     ''' <summary>
     ''' Returns Nothing when reading the database setting throws, after showing error #17.
     ''' </summary>
-    Function qetconstring() As String
+    Function getconstring() As String
         Try
             mainForm.db.Text = My.Settings.db
             Dim constring As String = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & mainForm.db.Text

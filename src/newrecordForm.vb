@@ -41,7 +41,7 @@ Public Class newrecordForm
         Try
             ' Reset drops the rows of an earlier call, so Fill does not add them again.
             dsb.Reset()
-            con.ConnectionString = mainForm.qetconstring()
+            con.ConnectionString = mainForm.getconstring()
             sql = "SELECT ID,Name FROM Groups "
             da = New OleDbDataAdapter(sql, con)
             da.Fill(dsb, "Groups")
@@ -105,7 +105,7 @@ Public Class newrecordForm
             Exit Sub
         End If
 
-        con.ConnectionString = mainForm.qetconstring()
+        con.ConnectionString = mainForm.getconstring()
         ds.Reset()
         Try
             commit()
