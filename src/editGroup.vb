@@ -13,7 +13,7 @@ Public Class editGroup
 
     End Sub
 
-    Private Sub Form11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub editGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.txtGroupName.Text = groupsForm.txtIDName.Text
         Me.btnCommit.Text = mainForm.btnEdit.Text
         Me.Button1.Text = mainForm.buttona1.Text

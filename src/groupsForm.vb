@@ -71,7 +71,7 @@ Public Class groupsForm
     End Function
 
 
-    Private Sub Form9_Load_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub groupsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
         db.Text = My.Settings.db

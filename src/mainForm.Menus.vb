@@ -124,19 +124,19 @@ Partial Public Class mainForm
     Private Sub txtSurname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSurname.TextChanged
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela1.Click
+    Private Sub Labela1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela1.Click
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela6.Click
+    Private Sub Labela6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela6.Click
     End Sub
 
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela8.Click
+    Private Sub Labela8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela8.Click
     End Sub
 
     Private Sub txtAddress2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAddress2.TextChanged
     End Sub
 
-    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela10.Click
+    Private Sub Labela10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela10.Click
     End Sub
 
     Private Sub txtPostcode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPostcode.TextChanged
@@ -148,10 +148,10 @@ Partial Public Class mainForm
     Private Sub txtAddress1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAddress1.TextChanged
     End Sub
 
-    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela7.Click
+    Private Sub Labela7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela7.Click
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela2.Click
+    Private Sub Labela2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela2.Click
     End Sub
 
     Private Sub txtNotes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNotes.TextChanged
@@ -163,7 +163,7 @@ Partial Public Class mainForm
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles custBtn.Click
+    Private Sub custBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles custBtn.Click
         customiseForm.ShowDialog()
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class mainForm
         End If
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resetButton.Click
+    Private Sub resetButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resetButton.Click
         ' The warning does not return, so the reset carries on either way.
         If db.Text.Length = 0 Then MsgBox("(error #8) " + msgtext1.Text)
         searchBox.Text = ""
@@ -541,15 +541,15 @@ Partial Public Class mainForm
         advsearchform.ShowDialog()
     End Sub
 
-    Private Sub Label2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela4.Click
+    Private Sub Labela4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela4.Click
 
     End Sub
 
-    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela9.Click
+    Private Sub Labela9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labela9.Click
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGroup.TextChanged
+    Private Sub txtGroup_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGroup.TextChanged
 
     End Sub
 
@@ -681,7 +681,7 @@ Partial Public Class mainForm
         populateListbox()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emailBtn.Click
+    Private Sub emailBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emailBtn.Click
         Dim email As String
         email = "mailto:" + txtEmail.Text
 

@@ -9,7 +9,7 @@ Imports Microsoft.Win32
 Partial Public Class mainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = Application.StartupPath
 
         db.Text = My.Settings.db
@@ -182,7 +182,7 @@ Partial Public Class mainForm
     End Sub
 
 
-    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
 
         ' An empty ID means no contact is loaded, so there is nothing to edit.
         If ID.Text.Length > 0 Then

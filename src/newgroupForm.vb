@@ -15,7 +15,7 @@ Public Class newgroupForm
         Me.Close()
     End Sub
 
-    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub newgroupForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Button1.Text = mainForm.buttona1.Text
         Me.Text = mainForm.Titlea8.Text
         GroupBox1.Text = mainForm.GroupBoxa7.Text
