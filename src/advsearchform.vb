@@ -60,7 +60,7 @@ Public Class advsearchform
             ' In the column order of the SELECT in btnFind_Click.
             Dim fields() As Control = {mainForm.ID, mainForm.txtFirstName, mainForm.txtSurname, mainForm.txtAddress1, mainForm.txtAddress2, _
                 mainForm.txtPhone1, mainForm.txtPhone2, mainForm.txtPostcode, mainForm.txtEmail, mainForm.txtNotes, mainForm.GroupID}
-            For i As Integer = 0 To 10
+            For i As Integer = 0 To fields.Length - 1
                 fields(i).Text = row(i).ToString()
             Next
 

@@ -70,20 +70,18 @@ Public Class editGroup
     ''' database path into mainForm.db.
     ''' </summary>
     Function getconstring() As String
-        Dim con As String = Nothing
+        Dim constring As String = Nothing
 
         Try
             mainForm.db.Text = My.Settings.db
-            con = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & mainForm.db.Text
+            constring = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & mainForm.db.Text
         Catch ex As Exception
             MsgBox("(error#30) " & mainForm.msgtext1.Text)
         End Try
-        Return (con)
+        Return constring
     End Function
     Function qt(ByVal origText As String) As String
-        Dim x As String = origText
-        x = x.Replace("'", "''")
-        Return x
+        Return origText.Replace("'", "''")
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

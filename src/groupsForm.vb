@@ -50,8 +50,7 @@ Public Class groupsForm
                 setid = i + 1
                 ' The shown number is the list position, not the ID: row 0 named Family reads "1
                 ' Family".
-                Dim sn As String = setid.ToString + " " + ds.Tables("Groups").Rows(i).Item(1)
-                GroupList.Items.Add(sn)
+                GroupList.Items.Add(setid.ToString + " " + ds.Tables("Groups").Rows(i).Item(1))
             Next
         Catch ex As Exception
             MsgBox("(error #26) " + mainForm.msgtext2.Text)
@@ -62,8 +61,7 @@ Public Class groupsForm
 
         Try
             db.Text = My.Settings.db
-            Dim connstring As String = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " + db.Text
-            Return connstring
+            Return "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " + db.Text
            
         Catch ex As Exception
             MsgBox("(error #27) " + mainForm.msgtext1.Text)
@@ -118,7 +116,7 @@ Public Class groupsForm
     Private Sub GroupList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupList.SelectedIndexChanged
         Try
             Dim i As Integer
-            i = GroupList.SelectedIndex.ToString
+            i = GroupList.SelectedIndex
             ' List item i was built from row i, so the list and the table must stay in the same
             ' order.
             txtID.Text = ds.Tables("Groups").Rows(i).Item(0)
@@ -144,7 +142,6 @@ Public Class groupsForm
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim cb As New OleDb.OleDbCommandBuilder(da)
         If txtID.Text.Length > 0 Then
 
 

@@ -9,13 +9,12 @@ Partial Public Class mainForm
         ' The list position doubles as the row index into the AddressBook table. This holds only
         ' because populateListbox appends one item per row, in table order, after the list has
         ' been cleared.
-        inc = searchList.SelectedIndex.ToString()
+        inc = searchList.SelectedIndex
         NavigateRecords()
     End Sub
 
 
     Private Sub deleteRec()
-        Dim dcmd As New OleDbCommandBuilder(da)
         Select Case MsgBox(infobox2.Text, MsgBoxStyle.YesNo)
             Case MsgBoxResult.Yes
                 con.ConnectionString = getconstring()
@@ -88,9 +87,7 @@ Partial Public Class mainForm
     ''' </summary>
     Function qt(ByVal origText As String) As String
         'format text for saving to database, replacing ' with ''
-        Dim tmpText As String = origText
-        tmpText = tmpText.Replace("'", "''")
-        Return tmpText
+        Return origText.Replace("'", "''")
     End Function
 
     ''' <summary>
@@ -98,10 +95,9 @@ Partial Public Class mainForm
     ''' it beforehand, normally through updateSearchList, or entries would be doubled.
     ''' </summary>
     Public Sub populateListbox()
-        Dim entry As String : Dim i As Integer : Dim j As Integer
+        Dim entry As String : Dim i As Integer
         Try
             For i = 0 To ds.Tables("AddressBook").Rows.Count - 1
-                j = i + 1
                 ' This must match exactly what LastNameToolStripMenuItem_Click stores, leading
                 ' space included. Any other order lists first name first.
                 If My.Settings.recordOrder = " Surname ASC" Then
@@ -339,7 +335,7 @@ Partial Public Class mainForm
         Dim xpos As Integer = 25
         Dim ypos As Integer = 25
         Dim singleline As String, printstring As String
-        Dim numchars As String = 80  'length of each line before return
+        Dim numchars As Integer = 80  'length of each line before return
         'Cut each line up into chunks of about 80 characters
 
         Try
@@ -421,8 +417,7 @@ Partial Public Class mainForm
             db.Text = My.Settings.db
             ' For example, a setting of C:\data\book.mdb gives
             ' "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = C:\data\book.mdb".
-            Dim constring As String = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & db.Text
-            Return constring
+            Return "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & db.Text
         Catch ex As Exception
             MsgBox("(error #9) " + msgtext1.Text)
         End Try
@@ -477,9 +472,7 @@ Partial Public Class mainForm
     Public Function getTemplatePath() As String
         Try
 
-            Dim constring As String = "bu.bu"
-
-            Return constring
+            Return "bu.bu"
         Catch ex As Exception
             MsgBox("(error #10) " + msgtext8.Text)
         End Try
@@ -565,9 +558,8 @@ Partial Public Class mainForm
 
     Private Sub ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox.SelectedIndexChanged
         ' This uses the same mapping as updateSearchList. Index 0 (no group) gives incb = -1 and
-        ' index 3 gives 2. The string returned by ToString is converted back to a number for the
-        ' subtraction.
-        incb = ComboBox.SelectedIndex.ToString() - 1
+        ' index 3 gives 2.
+        incb = ComboBox.SelectedIndex - 1
     End Sub
 
     Private Sub SearchList2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -606,9 +598,9 @@ Partial Public Class mainForm
                     ' Combo index 0 is the no-filter entry, so index n maps to grouparray row n-1.
                     ' Column 1 of that row is the value compared with groupidd. For example, index
                     ' 1 reads row 0.
-                    Dim groupid As String = ComboBox.SelectedIndex - 1
+                    Dim groupid As Integer = ComboBox.SelectedIndex - 1
                     sql += " groupidd= ?"
-                    cmd.Parameters.AddWithValue("@group", CStr(grouparray(groupid, 1)))
+                    cmd.Parameters.AddWithValue("@group", grouparray(groupid, 1))
 
                 End If
                 sql += ")"
@@ -682,14 +674,11 @@ Partial Public Class mainForm
     End Sub
 
     Private Sub emailBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles emailBtn.Click
-        Dim email As String
-        email = "mailto:" + txtEmail.Text
-
         ' More than one character is required. The single space that saveChanges stores for an
         ' empty box therefore counts as no address.
         If txtEmail.Text.Length > 1 Then
             ' A mailto: URI is opened by whatever program is registered for mail links.
-            Process.Start(email)
+            Process.Start("mailto:" + txtEmail.Text)
         Else
             MsgBox(infobox6.Text)
         End If

@@ -146,13 +146,9 @@ Partial Public Class mainForm
                 ' address 1 and 2, phone 1 and 2, postcode, email and notes.
                 GroupID.Text = ds.Tables("AddressBook").Rows(inc)(10)
 
-                Dim GroupNum As Object
-
-                GroupNum = ds.Tables("AddressBook").Rows(inc)(10)
-
                 ' The group name comes from the map built in populatecombobox, so that must have
                 ' run before a record is shown.
-                txtGroup.Text = grouparrayb(GroupNum, 2)
+                txtGroup.Text = grouparrayb(ds.Tables("AddressBook").Rows(inc)(10), 2)
 
             Catch ex As Exception
                 MsgBox("(error #3) " & msgtext3.Text)

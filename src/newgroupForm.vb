@@ -32,9 +32,7 @@ Public Class newgroupForm
         'This function replaces an apostrophe to double apostrophe
         'Useful if you are passing string values with apostrophe
         'into access database fields
-        Dim ct As String = origText  'current text
-        ct = ct.Replace("'", "''")
-        Return ct
+        Return origText.Replace("'", "''")
     End Function
 
     Private Sub btnCommit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCommit.Click
@@ -85,8 +83,7 @@ Public Class newgroupForm
     Function getconstring() As String
         Try
             mainForm.db.Text = My.Settings.db
-            Dim constring As String = "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & mainForm.db.Text
-            Return constring
+            Return "PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source = " & mainForm.db.Text
         Catch ex As Exception
             MsgBox("(error #17) " & mainForm.msgtext1.Text, MsgBoxStyle.OkOnly)
         End Try

@@ -79,9 +79,4 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
-    Public Class OleDbCommandBuilder
-        Public Sub New(ByVal adapter As OleDbDataAdapter)
-        End Sub
-    End Class
-
 End Namespace
