@@ -326,7 +326,7 @@ Partial Public Class mainForm
     ''' </summary>
     Private Sub SampleDoc_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles SampleDoc.PrintPage
 
-        Dim printfont As New Font("Ariel", 12, FontStyle.Regular)
+        Dim printfont As New Font("Arial", 12, FontStyle.Regular)
 
 
         Dim doc() As String = {Labela1.Text + " : " + txtFirstName.Text, Labela2.Text + " : " + txtSurname.Text, Labela4.Text + " : " + txtGroup.Text, Labela7.Text + " : " + txtAddress1.Text, Labela8.Text + " : " + txtAddress2.Text, Labela3.Text + " : " + txtPhone1.Text, Labela5.Text + " : " + txtPhone2.Text, Labela10.Text + " : " + txtPostcode.Text, "Email : " + txtEmail.Text, Labela6.Text + " : " + txtNotes.Text}
