@@ -7,7 +7,7 @@ Public Class groupsForm
 
     Dim inc As Integer
     Dim MaxRows As Integer
-    Dim con As New System.Data.oledb.oleDbConnection
+    Dim con As New System.Data.OleDb.OleDbConnection
     Dim ds As New DataSet
     Dim dsb As New DataSet
     Dim da As OleDb.OleDbDataAdapter
