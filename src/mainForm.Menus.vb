@@ -403,6 +403,9 @@ Partial Public Class mainForm
             documentTitle = loadD.FileName
             updateSearchList()
             populateListbox()
+            ComboBox.Items.Clear()
+            updateGroupList()
+            populatecombobox()
         End If
     End Sub
 

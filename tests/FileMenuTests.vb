@@ -19,11 +19,17 @@ Public Class FileMenuTests
     Sub LoadDatabaseListsTheChosenFileAndKeepsItAsTheSetting()
         RunUi(Sub()
                   Dim main = OpenMain()
-                  Dim other As String = MakeDatabase(TempFile(".mdb"), "INSERT INTO tblContacts (FirstName, Surname, groupidd) VALUES ('Eve', 'Stone', 0);")
+                  Dim other As String = MakeDatabase(TempFile(".mdb"), "INSERT INTO Groups (ID, Name) VALUES (3, 'CLUB'); INSERT INTO tblContacts (FirstName, Surname, groupidd) VALUES ('Eve', 'Stone', 3);")
                   Answer(ChooseFile(other))
                   main.LoadDatabaseToolStripMenuItem.PerformClick()
                   Assert.Equal({"Eve Stone"}, Items(main.searchList))
                   Assert.Equal(other, addressbook1.My.Settings.db)
+                  main.searchList.SelectedIndex = 0
+                  Assert.Equal("CLUB", main.txtGroup.Text)
+                  Assert.Equal({"All", "CLUB"}, main.ComboBox.Items.Cast(Of String).ToArray())
+                  main.ComboBox.SelectedIndex = 1
+                  main.searchButton.PerformClick()
+                  Assert.Equal({"Eve Stone"}, Items(main.searchList))
               End Sub)
     End Sub
 
